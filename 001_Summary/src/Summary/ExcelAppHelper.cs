@@ -1,0 +1,11 @@
+using System.Runtime.CompilerServices;
+
+namespace Summary
+{
+    /// <summary>
+    /// Empty class with no members; it holds no state or behaviour.
+    /// </summary>
+    public class ExcelAppHelper
+    {
+    }
+}
