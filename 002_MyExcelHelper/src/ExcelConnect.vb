@@ -37,5 +37,16 @@ Partial Public Class ExcelConnect
         Return m_Connected
     End Function
 
+    Private Function AttachExcel() As Boolean
+        ' Only an Excel that is already running is attached; none is started here.
+        Try
+            m_App = GetObject(, "Excel.Application")
+            m_Connected = m_App IsNot Nothing
+        Catch
+            m_Connected = False
+        End Try
+        Return m_Connected
+    End Function
+
 
 End Class
