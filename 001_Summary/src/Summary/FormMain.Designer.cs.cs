@@ -1,6 +1,5 @@
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using SoftRegAPIVI;
 using System.Drawing;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
