@@ -97,7 +97,7 @@ End Function
 Public Shared Function GetExcelVersion_ByApp(ByVal xlApp As Excel.Application) As Double
     Dim version As Double = 0
     Try
-        version = Convert.ToDouble(xlApp.Version)
+        version = Convert.ToDouble(xlApp.Version, Globalization.CultureInfo.InvariantCulture)
     Catch
         version = 0
     End Try
@@ -105,7 +105,7 @@ Public Shared Function GetExcelVersion_ByApp(ByVal xlApp As Excel.Application) A
 End Function
 
 Public Shared Function GetSelectionValid(ByVal xlApp As Excel.Application) As Excel.Range
-    Dim xlRng As Excel.Range = xlApp.Selection
+    Dim xlRng As Excel.Range = TryCast(xlApp.Selection, Excel.Range)
     If xlRng Is Nothing Then
         Return Nothing
     Else

@@ -81,6 +81,14 @@ Public Class ExcelHelperTests
     Public Sub GetExcelVersion_ByApp_ReadsTheVersionTextAsANumber()
         Dim app As New Application()
         Assert.Equal(16.0, ExcelHelper.GetExcelVersion_ByApp(app))
+        ' Excel writes the version with a dot whatever the culture; in German the dot groups digits.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Equal(16.0, ExcelHelper.GetExcelVersion_ByApp(app))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         app.Version = "unknown"
         Assert.Equal(0.0, ExcelHelper.GetExcelVersion_ByApp(app))
     End Sub
@@ -99,6 +107,10 @@ Public Class ExcelHelperTests
         Assert.Equal("c3", valid(2, 2).Value)
 
         ws.Cells(5, 5).Select()
+        Assert.Null(ExcelHelper.GetSelectionValid(app))
+
+        ' A chart or shape is selected: the selection is no range.
+        app.Selection = New Object()
         Assert.Null(ExcelHelper.GetSelectionValid(app))
     End Sub
 End Class
