@@ -1,6 +1,5 @@
 using Microsoft.VisualBasic.CompilerServices;
 using Summary;
-using System.Runtime.CompilerServices;
 
 namespace Reporting.Settings
 {
