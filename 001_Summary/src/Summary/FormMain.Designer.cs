@@ -1,8 +1,3 @@
-using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
-using System.Drawing;
-using System.Runtime.CompilerServices;
-using System.Windows.Forms;
 using WizardControl;
 
 namespace Summary {
@@ -322,7 +317,7 @@ namespace Summary {
 			// 
 			// PictureBox1
 			// 
-			this.PictureBox1.Image = ((System.Drawing.Image)(ImageTable.CX));
+			this.PictureBox1.Image = ImageTable.CX;
 			this.PictureBox1.Location = new System.Drawing.Point(33, 6);
 			this.PictureBox1.Name = "PictureBox1";
 			this.PictureBox1.Size = new System.Drawing.Size(116, 78);
@@ -415,7 +410,7 @@ namespace Summary {
 			// 
 			// PictureBox2
 			// 
-			this.PictureBox2.Image = ((System.Drawing.Image)(ImageTable.kt));
+			this.PictureBox2.Image = ImageTable.kt;
 			this.PictureBox2.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox2.Name = "PictureBox2";
 			this.PictureBox2.Size = new System.Drawing.Size(602, 357);
@@ -424,7 +419,7 @@ namespace Summary {
 			// 
 			// Button1
 			// 
-			this.Button1.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button1.Image = ImageTable.SK;
 			this.Button1.Location = new System.Drawing.Point(562, 70);
 			this.Button1.Name = "Button1";
 			this.Button1.Size = new System.Drawing.Size(91, 59);
@@ -504,7 +499,7 @@ namespace Summary {
 			// 
 			// PictureBox3
 			// 
-			this.PictureBox3.Image = ((System.Drawing.Image)(ImageTable.t50));
+			this.PictureBox3.Image = ImageTable.t50;
 			this.PictureBox3.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox3.Name = "PictureBox3";
 			this.PictureBox3.Size = new System.Drawing.Size(602, 357);
@@ -537,7 +532,7 @@ namespace Summary {
 			// 
 			// Button2
 			// 
-			this.Button2.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button2.Image = ImageTable.SK;
 			this.Button2.Location = new System.Drawing.Point(562, 70);
 			this.Button2.Name = "Button2";
 			this.Button2.Size = new System.Drawing.Size(91, 59);
@@ -617,7 +612,7 @@ namespace Summary {
 			// 
 			// PictureBox6
 			// 
-			this.PictureBox6.Image = ((System.Drawing.Image)(ImageTable.z1));
+			this.PictureBox6.Image = ImageTable.z1;
 			this.PictureBox6.Location = new System.Drawing.Point(8, 11);
 			this.PictureBox6.Name = "PictureBox6";
 			this.PictureBox6.Size = new System.Drawing.Size(602, 364);
@@ -650,7 +645,7 @@ namespace Summary {
 			// 
 			// Button5
 			// 
-			this.Button5.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button5.Image = ImageTable.SK;
 			this.Button5.Location = new System.Drawing.Point(562, 70);
 			this.Button5.Name = "Button5";
 			this.Button5.Size = new System.Drawing.Size(91, 59);
@@ -730,7 +725,7 @@ namespace Summary {
 			// 
 			// PictureBox11
 			// 
-			this.PictureBox11.Image = ((System.Drawing.Image)(ImageTable.t45));
+			this.PictureBox11.Image = ImageTable.t45;
 			this.PictureBox11.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox11.Name = "PictureBox11";
 			this.PictureBox11.Size = new System.Drawing.Size(602, 365);
@@ -763,7 +758,7 @@ namespace Summary {
 			// 
 			// Button13
 			// 
-			this.Button13.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button13.Image = ImageTable.SK;
 			this.Button13.Location = new System.Drawing.Point(562, 70);
 			this.Button13.Name = "Button13";
 			this.Button13.Size = new System.Drawing.Size(91, 59);
@@ -843,7 +838,7 @@ namespace Summary {
 			// 
 			// PictureBox12
 			// 
-			this.PictureBox12.Image = ((System.Drawing.Image)(ImageTable.t46));
+			this.PictureBox12.Image = ImageTable.t46;
 			this.PictureBox12.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox12.Name = "PictureBox12";
 			this.PictureBox12.Size = new System.Drawing.Size(602, 357);
@@ -876,7 +871,7 @@ namespace Summary {
 			// 
 			// Button14
 			// 
-			this.Button14.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button14.Image = ImageTable.SK;
 			this.Button14.Location = new System.Drawing.Point(562, 70);
 			this.Button14.Name = "Button14";
 			this.Button14.Size = new System.Drawing.Size(91, 59);
@@ -955,7 +950,7 @@ namespace Summary {
 			// 
 			// PictureBox14
 			// 
-			this.PictureBox14.Image = ((System.Drawing.Image)(ImageTable.x1));
+			this.PictureBox14.Image = ImageTable.x1;
 			this.PictureBox14.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox14.Name = "PictureBox14";
 			this.PictureBox14.Size = new System.Drawing.Size(602, 357);
@@ -988,7 +983,7 @@ namespace Summary {
 			// 
 			// Button16
 			// 
-			this.Button16.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button16.Image = ImageTable.SK;
 			this.Button16.Location = new System.Drawing.Point(562, 70);
 			this.Button16.Name = "Button16";
 			this.Button16.Size = new System.Drawing.Size(91, 59);
@@ -1067,7 +1062,7 @@ namespace Summary {
 			// 
 			// PictureBox10
 			// 
-			this.PictureBox10.Image = ((System.Drawing.Image)(ImageTable.t44));
+			this.PictureBox10.Image = ImageTable.t44;
 			this.PictureBox10.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox10.Name = "PictureBox10";
 			this.PictureBox10.Size = new System.Drawing.Size(602, 363);
@@ -1100,7 +1095,7 @@ namespace Summary {
 			// 
 			// Button11
 			// 
-			this.Button11.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button11.Image = ImageTable.SK;
 			this.Button11.Location = new System.Drawing.Point(562, 70);
 			this.Button11.Name = "Button11";
 			this.Button11.Size = new System.Drawing.Size(91, 59);
@@ -1179,7 +1174,7 @@ namespace Summary {
 			// 
 			// PictureBox9
 			// 
-			this.PictureBox9.Image = ((System.Drawing.Image)(ImageTable.h1));
+			this.PictureBox9.Image = ImageTable.h1;
 			this.PictureBox9.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox9.Name = "PictureBox9";
 			this.PictureBox9.Size = new System.Drawing.Size(602, 357);
@@ -1212,7 +1207,7 @@ namespace Summary {
 			// 
 			// Button8
 			// 
-			this.Button8.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button8.Image = ImageTable.SK;
 			this.Button8.Location = new System.Drawing.Point(562, 70);
 			this.Button8.Name = "Button8";
 			this.Button8.Size = new System.Drawing.Size(91, 59);
@@ -1292,7 +1287,7 @@ namespace Summary {
 			// 
 			// PictureBox13
 			// 
-			this.PictureBox13.Image = ((System.Drawing.Image)(ImageTable.h2));
+			this.PictureBox13.Image = ImageTable.h2;
 			this.PictureBox13.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox13.Name = "PictureBox13";
 			this.PictureBox13.Size = new System.Drawing.Size(602, 357);
@@ -1325,7 +1320,7 @@ namespace Summary {
 			// 
 			// Button15
 			// 
-			this.Button15.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button15.Image = ImageTable.SK;
 			this.Button15.Location = new System.Drawing.Point(562, 70);
 			this.Button15.Name = "Button15";
 			this.Button15.Size = new System.Drawing.Size(91, 59);
@@ -1404,7 +1399,7 @@ namespace Summary {
 			// 
 			// PictureBox4
 			// 
-			this.PictureBox4.Image = ((System.Drawing.Image)(ImageTable.h4));
+			this.PictureBox4.Image = ImageTable.h4;
 			this.PictureBox4.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox4.Name = "PictureBox4";
 			this.PictureBox4.Size = new System.Drawing.Size(602, 357);
@@ -1437,7 +1432,7 @@ namespace Summary {
 			// 
 			// Button3
 			// 
-			this.Button3.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button3.Image = ImageTable.SK;
 			this.Button3.Location = new System.Drawing.Point(562, 70);
 			this.Button3.Name = "Button3";
 			this.Button3.Size = new System.Drawing.Size(91, 59);
@@ -1516,7 +1511,7 @@ namespace Summary {
 			// 
 			// PictureBox5
 			// 
-			this.PictureBox5.Image = ((System.Drawing.Image)(ImageTable.h3));
+			this.PictureBox5.Image = ImageTable.h3;
 			this.PictureBox5.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox5.Name = "PictureBox5";
 			this.PictureBox5.Size = new System.Drawing.Size(602, 357);
@@ -1549,7 +1544,7 @@ namespace Summary {
 			// 
 			// Button4
 			// 
-			this.Button4.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button4.Image = ImageTable.SK;
 			this.Button4.Location = new System.Drawing.Point(562, 70);
 			this.Button4.Name = "Button4";
 			this.Button4.Size = new System.Drawing.Size(91, 59);
@@ -1628,7 +1623,7 @@ namespace Summary {
 			// 
 			// PictureBox7
 			// 
-			this.PictureBox7.Image = ((System.Drawing.Image)(ImageTable.o4));
+			this.PictureBox7.Image = ImageTable.o4;
 			this.PictureBox7.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox7.Name = "PictureBox7";
 			this.PictureBox7.Size = new System.Drawing.Size(602, 357);
@@ -1661,7 +1656,7 @@ namespace Summary {
 			// 
 			// Button6
 			// 
-			this.Button6.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button6.Image = ImageTable.SK;
 			this.Button6.Location = new System.Drawing.Point(562, 70);
 			this.Button6.Name = "Button6";
 			this.Button6.Size = new System.Drawing.Size(91, 59);
@@ -1740,7 +1735,7 @@ namespace Summary {
 			// 
 			// PictureBox8
 			// 
-			this.PictureBox8.Image = ((System.Drawing.Image)(ImageTable.s2));
+			this.PictureBox8.Image = ImageTable.s2;
 			this.PictureBox8.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox8.Name = "PictureBox8";
 			this.PictureBox8.Size = new System.Drawing.Size(602, 385);
@@ -1773,7 +1768,7 @@ namespace Summary {
 			// 
 			// Button7
 			// 
-			this.Button7.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button7.Image = ImageTable.SK;
 			this.Button7.Location = new System.Drawing.Point(562, 70);
 			this.Button7.Name = "Button7";
 			this.Button7.Size = new System.Drawing.Size(91, 59);
@@ -1870,7 +1865,7 @@ namespace Summary {
 			// 
 			// Button10
 			// 
-			this.Button10.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button10.Image = ImageTable.SK;
 			this.Button10.Location = new System.Drawing.Point(563, 206);
 			this.Button10.Name = "Button10";
 			this.Button10.Size = new System.Drawing.Size(91, 59);
@@ -1905,7 +1900,7 @@ namespace Summary {
 			// 
 			// Button9
 			// 
-			this.Button9.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button9.Image = ImageTable.SK;
 			this.Button9.Location = new System.Drawing.Point(563, 70);
 			this.Button9.Name = "Button9";
 			this.Button9.Size = new System.Drawing.Size(91, 59);
@@ -1984,7 +1979,7 @@ namespace Summary {
 			// 
 			// PictureBox15
 			// 
-			this.PictureBox15.Image = ((System.Drawing.Image)(ImageTable.m3));
+			this.PictureBox15.Image = ImageTable.m3;
 			this.PictureBox15.Location = new System.Drawing.Point(8, 12);
 			this.PictureBox15.Name = "PictureBox15";
 			this.PictureBox15.Size = new System.Drawing.Size(602, 340);
@@ -2017,7 +2012,7 @@ namespace Summary {
 			// 
 			// Button18
 			// 
-			this.Button18.Image = ((System.Drawing.Image)(ImageTable.SK));
+			this.Button18.Image = ImageTable.SK;
 			this.Button18.Location = new System.Drawing.Point(562, 70);
 			this.Button18.Name = "Button18";
 			this.Button18.Size = new System.Drawing.Size(91, 59);
@@ -2190,7 +2185,7 @@ namespace Summary {
 			// 
 			// Button17
 			// 
-			this.Button17.Image = ((System.Drawing.Image)(ImageTable.SKw));
+			this.Button17.Image = ImageTable.SKw;
 			this.Button17.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			this.Button17.Location = new System.Drawing.Point(89, 292);
 			this.Button17.Name = "Button17";
@@ -2226,7 +2221,7 @@ namespace Summary {
 			// 
 			// Button12
 			// 
-			this.Button12.Image = ((System.Drawing.Image)(ImageTable.SortFix));
+			this.Button12.Image = ImageTable.SortFix;
 			this.Button12.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			this.Button12.Location = new System.Drawing.Point(326, 292);
 			this.Button12.Name = "Button12";
